@@ -212,7 +212,7 @@ Partial Public Class ChartPageForm
                                  AND snb_dc <> '1' ", EscapeSql(KChart(o)))
                         ' A chart with no open care charge keeps its KChart entry but leaves
                         ' KNAME, Kbirth and KTel as Nothing.
-                        If My_SELECT(myCon, q, "care").Rows.Count <> 0 Then
+                        If My_SELECT(myCon, q, WSREC.DBDir).Rows.Count <> 0 Then
                             Kbirth(o) = r("wj_birthday")
                             KTel(o) = r("wj_hptel")
                             KNAME(o) = r("wj_suname")

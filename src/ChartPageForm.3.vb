@@ -292,6 +292,7 @@ Partial Public Class ChartPageForm
                     .Top = Screen.PrimaryScreen.Bounds.Top
                     .StartPosition = FormStartPosition.Manual
                 End If
+                .Parent = Nothing : .TopLevel = True
                 .ShowDialog()
             End With
 
@@ -326,6 +327,7 @@ Partial Public Class ChartPageForm
                     .Top = Screen.PrimaryScreen.Bounds.Top
                     .StartPosition = FormStartPosition.Manual
                 End If
+                .Parent = Nothing : .TopLevel = True
                 .ShowDialog()
             End With
         End If
@@ -374,7 +376,7 @@ Partial Public Class ChartPageForm
     End Sub
 
 
-    Private Sub btnBefore_Click(sender As Object, e As EventArgs)
+    Private Sub btnBefore_Click(sender As Object, e As EventArgs) Handles btnBefore.Click
         Reset()
         If BeforeInfo = 1 Then
             NowFormIndex = NowFormIndex - 3
@@ -413,7 +415,7 @@ Partial Public Class ChartPageForm
         ShowPatientPage(UpCount, PatientInfo)
     End Sub
 
-    Private Sub btnHome_Click(sender As Object, e As EventArgs)
+    Private Sub btnHome_Click(sender As Object, e As EventArgs) Handles btnHome.Click
         Dim openForm As Form
         Dim fName As String
         ' Disposes this form first, then every open form named FF{n} from NowFormIndex down to

@@ -6,7 +6,7 @@ Partial Public Class KioskHomeForm
     Inherits System.Windows.Forms.Form
     Implements ITimer
 
-    Private Sub btnkpinput_Click(sender As Object, e As EventArgs) Handles btnkpinput.Click
+    Private Sub btnkpinput_Click(sender As Object, e As EventArgs) Handles KeypadInputButton.Click
         ' Val on a non-numeric entry gives 0. Commas are removed before parsing and re-added by
         ' Format, e.g. 12345 shows as "12,345". The cursor is moved to the end so keypad input
         ' keeps appending.
@@ -53,10 +53,16 @@ Partial Public Class KioskHomeForm
     End Sub
 
     ''' <summary>
-    ''' Every keypad button gives focus back to the amount box so the next key goes into it.
+    ''' A digit key appends its digit (the last character of its name, btnkp0 .. btnkp9) and the delete key
+    ''' takes the last one off; every keypad button gives focus back to the amount box.
     ''' </summary>
-    Private Sub btnkp1_GotFocus(sender As Object, e As EventArgs) Handles btnkp0.Click, btnkpdel.Click, btnkp9.Click, btnkp8.Click, btnkp7.Click, _
-                btnkp5.Click, btnkp6.Click, btnkp4.Click, btnkp2.Click, btnkp1.Click
+    Private Sub btnkp1_GotFocus(sender As Object, e As EventArgs) Handles KeypadButton0.Click, KeypadDeleteButton.Click, KeypadButton9.Click, KeypadButton8.Click, KeypadButton7.Click, _
+                KeypadButton5.Click, KeypadButton6.Click, KeypadButton4.Click, Key3Button.Click, KeypadButton2.Click, KeypadButton1.Click
+        If sender Is KeypadDeleteButton Then
+            If txtKumak.Text <> "" Then txtKumak.Text = Strings.Left(txtKumak.Text, Len(txtKumak.Text) - 1)
+        Else
+            txtKumak.Text = txtKumak.Text & Strings.Right(sender.Name, 1)
+        End If
         txtKumak.Focus()
     End Sub
 
@@ -208,7 +214,7 @@ Partial Public Class KioskHomeForm
     End Sub
 
 
-    Private Sub chkCal01_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub chkCal01_CheckedChanged(sender As Object, e As EventArgs) Handles chkCare01.CheckedChanged, chkCare02.CheckedChanged, chkCare03.CheckedChanged
         txtKumak.Text = ""
         lblMinapChong.Text = ""
         lblMiRestChong.Text = ""
@@ -245,7 +251,7 @@ Partial Public Class KioskHomeForm
         txtKumak.Text = ""
     End Sub
 
-    Private Sub btnReset_Click(sender As Object, e As EventArgs)
+    Private Sub btnReset_Click(sender As Object, e As EventArgs) Handles btnReset.Click
 
         init()
 
@@ -271,7 +277,7 @@ Partial Public Class KioskHomeForm
         lblMiRestChong.Text = Format(minapChong, "#,##0")
     End Sub
 
-    Private Sub btnSunap_Click(sender As Object, e As EventArgs)
+    Private Sub btnSunap_Click(sender As Object, e As EventArgs) Handles btnSunap.Click
 
         ' An empty entry and an entry that parses to 0 are both refused.
         If txtKumak.Text = "" Or Val(Replace(txtKumak.Text, ",", "")) = 0 Then
@@ -282,9 +288,9 @@ Partial Public Class KioskHomeForm
         Dim PrintCheck As String = modCommon.WSREC.Setup251         '차팅관련 수납취소 setup
         ' With setup "Y" the rows are checked so that all of them belong to one vendor.
         If PrintCheck = "Y" Then     'Y 이면 미출력이 "카운터전달" or '미발행' 인 경우  수납불가
-            Call paymentrChartCareAdd(True)
+            If paymentrChartCareAdd(True) Then Call CareResultShow()
         Else
-            Call paymentrChartCareAdd(False)        '무조건 수납가능
+            If paymentrChartCareAdd(False) Then Call CareResultShow() '무조건 수납가능
         End If
 
     End Sub
@@ -328,13 +334,12 @@ Partial Public Class KioskHomeForm
                             modCommon.Msg("수납하실 환자의 거래처의 정보가 2개 이상 선택되었습니다. 하나의 거래처만 선택해 주세요.", MessageBoxButtons.OK, 1, "")
                             Return False
                         End If
-                    Else
-                        ' Element 0 of osnblR is never filled. Records occupy indexes 1 to nn.
-                        nn = nn + 1
-                        ReDim Preserve osnblR(nn)
-
-                        Call spreadToSnblCare(Row, osnblR(nn), objSnbR, Snymd)
                     End If
+                    ' Element 0 of osnblR is never filled. Records occupy indexes 1 to nn.
+                    nn = nn + 1
+                    ReDim Preserve osnblR(nn)
+
+                    Call spreadToSnblCare(Row, osnblR(nn), objSnbR, Snymd)
                 End If
             Next
         End With
@@ -344,6 +349,9 @@ Partial Public Class KioskHomeForm
             Return False
         End If
 
+        ' The built records are written as PaymentForm.paymentChartAdd writes its own.
+        Call snblCareAdd(osnblR)
+        Return True
     End Function
 
     Private Sub spreadToSnblCare(ByVal Row As Integer, ByRef osnblR As modkioskQuarevik.snblRecord, ByVal snbR As modkioskQuarevik.snbRecord, ByVal Snymd As String, Optional ByRef advanceRest As Double = 0, Optional ByVal depositMinusTrue As Boolean = False)

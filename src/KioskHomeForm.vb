@@ -67,7 +67,7 @@ Partial Public Class KioskHomeForm
     Public patnChart As String
     Public ServiceType As Integer
 
-    Private _currentUser As pelnodexVarSetup.clsVarSetup.userRecord
+    Private _currentUser As cspVarSetup.clsVarSetup.userRecord
 
     'Form은 Dispose를 재정의하여 구성 요소 목록을 정리합니다.
     <System.Diagnostics.DebuggerNonUserCode()> _

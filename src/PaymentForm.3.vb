@@ -174,6 +174,7 @@ Partial Public Class PaymentForm
                     .Top = Screen.PrimaryScreen.Bounds.Top
                     .StartPosition = FormStartPosition.Manual
                 End If
+                .Parent = Nothing : .TopLevel = True
                 .ShowDialog()
             End With
         Else
@@ -201,6 +202,7 @@ Partial Public Class PaymentForm
                     .Top = Screen.PrimaryScreen.Bounds.Top
                     .StartPosition = FormStartPosition.Manual
                 End If
+                .Parent = Nothing : .TopLevel = True
                 .ShowDialog()
             End With
         End If
@@ -272,6 +274,7 @@ Partial Public Class PaymentForm
                 .Top = Screen.PrimaryScreen.Bounds.Top
                 .StartPosition = FormStartPosition.Manual
             End If
+            .Parent = Nothing : .TopLevel = True
             .ShowDialog()
         End With
     End Sub

@@ -1,5 +1,5 @@
-Imports pelnodexModCommon.modCommon
-Imports pelnodexVarSetup.clsVarSetup
+Imports cspModCommon.modCommon
+Imports cspVarSetup.clsVarSetup
 
 Partial Public Class PaymentForm
     Inherits System.Windows.Forms.Form

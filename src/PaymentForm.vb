@@ -89,7 +89,7 @@ Partial Public Class PaymentForm
     ''' <summary>
     ''' Private to this form, and holds default field values until assigned.
     ''' </summary>
-    Dim CurrentUser As pelnodexVarSetup.clsVarSetup.userRecord
+    Dim CurrentUser As cspVarSetup.clsVarSetup.userRecord
 
     Public Pname As String
     Public Pbscode As String

@@ -312,12 +312,12 @@ Public Class clsKioskQuarevik
     End Sub
 
     ''' <summary>
-    ''' Reads the kioskibwon row for this computer into KS. It returns True only when a row
+    ''' Reads the kioskQuarevik row for this computer into KS. It returns True only when a row
     ''' exists.
     ''' </summary>
     Private Function KioskSet(myComName As String) As Boolean
         Dim mySql As String = _
-            String.Format(" SELECT * FROM kioskibwon WHERE kib_com = '{0}' ", myComName.Replace("\", "\\").Replace("'", "''"))
+            String.Format(" SELECT * FROM kioskQuarevik WHERE kib_com = '{0}' ", myComName.Replace("\", "\\").Replace("'", "''"))
         Dim dt As DataTable = My_SELECT(myCon, mySql, WSREC.DBDir)
         ' Only the first matching row is read, so duplicate rows for one computer are ignored.
         ' With no row, KS is left untouched and False is returned.

@@ -276,7 +276,7 @@ Partial Public Class frmKIBsetting
         Dim sSql As String
         ' KioskCom is escaped before it goes into the SQL text. The & "" turns Nothing into an
         ' empty string.
-        sSql = String.Format(" UPDATE kioskibwon SET kib_hplogo = null 
+        sSql = String.Format(" UPDATE kioskQuarevik SET kib_hplogo = null 
                  WHERE kib_com = '{0}' ", MySqlHelper.EscapeString(KioskCom & ""))
 
         modCommon.My_EXECUTE(modCommon.myCon, sSql, modCommon.WSREC.DBDir)

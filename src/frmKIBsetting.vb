@@ -6,6 +6,7 @@ Imports System.Data.OleDb
 Imports MySql.Data.MySqlClient
 
 
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
 Partial Public Class frmKIBsetting
     Inherits System.Windows.Forms.Form
 
@@ -76,7 +77,7 @@ Partial Public Class frmKIBsetting
     End Sub
 
 
-    Private Sub frmKIBsetting_Load(sender As System.Object, e As System.EventArgs)
+    Private Sub frmKIBsetting_Load(sender As System.Object, e As System.EventArgs) Handles Me.Load
 
         Dim strSql As String
         Dim SelectDt As DataTable
@@ -158,7 +159,7 @@ Partial Public Class frmKIBsetting
                 Call Msg("경로를 입력한 후 저장해 주세요!!", MessageBoxButtons.OK, 1, "")
                 Exit Sub
             Else
-                If Trim(Left(txtWebPath.Text, 23)) = "https://www.youtube.com" Then
+                If Trim(Strings.Left(txtWebPath.Text, 23)) = "https://www.youtube.com" Then
                     rb_AD07.Checked = True
                 End If
             End If
@@ -167,7 +168,7 @@ Partial Public Class frmKIBsetting
                 Call Msg("경로를 입력한 후 저장해 주세요!!", MessageBoxButtons.OK, 1, "")
                 Exit Sub
             Else
-                If Trim(Left(txtWebPath.Text, 23)) = "https://www.youtube.com" Then
+                If Trim(Strings.Left(txtWebPath.Text, 23)) = "https://www.youtube.com" Then
                 Else
                     rb_AD06.Checked = True
                 End If
