@@ -201,7 +201,7 @@ Partial Public Class frmKIBsetting
         ' items.
         cmbAnneSpeed.SelectedIndex = 2
         rb_P01.Checked = True
-        cmbDaegiTime.SelectedItem = 30
+        cmbDaegiTime.SelectedItem = 60
         AdOption01Radio.Checked = True
         '------------------------------------------------------------------------------------------------------------------------------------------------------------
         txtAdAll_path01.Text = ""

@@ -13,11 +13,11 @@ Partial Public Class frmKIBsetting
     Public cUsrR As userRecord
     ''' <summary>The computer whose settings are shown.</summary>
     Public KioskCom As String
-    Dim img As PickedImage
+    Friend img As PickedImage
     ''' <summary>True while the logo box holds a newly picked logo that is not saved yet; likewise for each ad slot.</summary>
-    Dim LogoExist As Boolean
-    Dim AdAllimgExist1, AdAllimgExist2, AdAllimgExist3, AdAllimgExist4, AdAllimgExist5 As Boolean
-    Dim AdHalfimgExist1, AdHalfimgExist2, AdHalfimgExist3, AdHalfimgExist4, AdHalfimgExist5 As Boolean
+    Friend LogoExist As Boolean
+    Friend AdAllimgExist1, AdAllimgExist2, AdAllimgExist3, AdAllimgExist4, AdAllimgExist5 As Boolean
+    Friend AdHalfimgExist1, AdHalfimgExist2, AdHalfimgExist3, AdHalfimgExist4, AdHalfimgExist5 As Boolean
 
     ''' <summary>
     ''' gubun "01" to "10" as in btnADClickActive: empties that slot (path, picture, exist flag) and, as the

@@ -1,0 +1,3 @@
+Public Class CareTests
+    Inherits KioskTest
+End Class

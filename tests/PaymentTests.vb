@@ -1,0 +1,3 @@
+Public Class PaymentTests
+    Inherits KioskTest
+End Class

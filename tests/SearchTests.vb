@@ -1,0 +1,3 @@
+Public Class SearchTests
+    Inherits KioskTest
+End Class

@@ -1,0 +1,3 @@
+Public Class StartScreenTests
+    Inherits KioskTest
+End Class

@@ -1,0 +1,3 @@
+Public Class TimeoutTests
+    Inherits KioskTest
+End Class
