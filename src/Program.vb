@@ -22,6 +22,7 @@ Module Program
         End With
         Dim user As New userRecord With {.ID = setting("UserID")}
 
+        modkioskQuarevik.kibTableCreate()
         Dim kiosk As New clsKioskQuarevik
         If args.Length > 0 AndAlso args(0) = "settings" Then
             kiosk.Mainshow(user)

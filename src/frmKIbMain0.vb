@@ -81,7 +81,7 @@ Public Class frmKIbMain0
         End With
         With pnlAd
             .SetBounds(0, 210, 1080, 700)
-            .BackColor = Color.Black
+            .BackColor = Color.White
         End With
         pbAd.Dock = DockStyle.Fill
         pbAd.SizeMode = PictureBoxSizeMode.Zoom
@@ -89,13 +89,13 @@ Public Class frmKIbMain0
         amp_ad.Dock = DockStyle.Fill
         pnlAd.Controls.AddRange(New Control() {pbAd, WB1, amp_ad})
 
-        rbService0.SetBounds(60, 940, 460, 90) : rbService0.Text = "입원비 수납" : rbService0.Checked = True
-        rbService1.SetBounds(560, 940, 460, 90) : rbService1.Text = "간병비 수납"
+        rbService0.SetBounds(60, 15, 460, 90) : rbService0.Text = "입원비 수납" : rbService0.Checked = True
+        rbService1.SetBounds(560, 15, 460, 90) : rbService1.Text = "간병비 수납"
         Dim pnlService As New Panel With {.Bounds = New Rectangle(0, 920, 1080, 120)}
         pnlService.Controls.AddRange(New Control() {rbService0, rbService1})
-        rbName.SetBounds(60, 1060, 320, 60) : rbName.Text = "이름 + 생년월일"
-        rbPhone.SetBounds(380, 1060, 340, 60) : rbPhone.Text = "생년월일 + 전화번호"
-        rbJumin.SetBounds(720, 1060, 320, 60) : rbJumin.Text = "주민등록번호"
+        rbName.SetBounds(60, 10, 320, 60) : rbName.Text = "이름 + 생년월일"
+        rbPhone.SetBounds(380, 10, 340, 60) : rbPhone.Text = "생년월일 + 전화번호"
+        rbJumin.SetBounds(720, 10, 320, 60) : rbJumin.Text = "주민등록번호"
         Dim pnlBonin As New Panel With {.Bounds = New Rectangle(0, 1050, 1080, 80)}
         pnlBonin.Controls.AddRange(New Control() {rbName, rbPhone, rbJumin})
         lblInput1.SetBounds(60, 1150, 300, 70)
