@@ -332,6 +332,7 @@ Partial Public Class ChartPageForm
             End With
         End If
 
+        DialogLoopEnd(Me)
         ' Runs only after ShowDialog returns. It flips clickOne, which the slot handlers check
         ' before acting.
         If clickOne = 0 Then

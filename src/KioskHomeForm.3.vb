@@ -96,6 +96,7 @@ Partial Public Class KioskHomeForm
             .Parent = Nothing : .TopLevel = True
             .ShowDialog()
         End With
+        DialogLoopEnd(Me)
     End Sub
 
 End Class

@@ -206,6 +206,7 @@ Partial Public Class PaymentForm
                 .ShowDialog()
             End With
         End If
+        DialogLoopEnd(Me)
         btnSunap.Enabled = True
     End Sub
     ''' <summary>

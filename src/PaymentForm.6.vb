@@ -68,6 +68,7 @@ Partial Public Class PaymentForm
             .ShowDialog()
             .Dispose()
         End With
+        DialogLoopEnd(Me)
     End Sub
 
     ''' <summary>

@@ -41,7 +41,7 @@ Public Class frmKIbMain0
 
     Friend WithEvents Timer_Anne As New Timer
     ''' <summary>The timer that turns the ad pictures; frmKibMain2 and frmKibMain3 hand in their own.</summary>
-    Protected WithEvents Timer_Ad As New Timer
+    Protected Friend WithEvents Timer_Ad As New Timer
     Protected adTimer As Timer
     Private adIndex As Integer
 

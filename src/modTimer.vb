@@ -19,4 +19,22 @@ Module modTimer
         End If
     End Sub
 
+    ''' <summary>
+    ''' Under Mono a dialog that is disposed while a dialog it opened is running keeps its own loop
+    ''' waiting for a quit message, which the dialog above took. Called once that dialog has returned:
+    ''' if frm was disposed meanwhile, its loop gets the quit message again.
+    ''' </summary>
+    Friend Sub DialogLoopEnd(ByVal frm As Form)
+        Dim xplat As Type = GetType(Form).Assembly.GetType("System.Windows.Forms.XplatUI")
+        Dim msgType As Type = GetType(Form).Assembly.GetType("System.Windows.Forms.Msg")
+        If Not frm.IsDisposed Or xplat Is Nothing Then Exit Sub
+        For Each openForm As Form In Application.OpenForms
+            If openForm.IsHandleCreated Then
+                xplat.GetMethod("PostMessage", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static, Nothing, {GetType(IntPtr), msgType, GetType(IntPtr), GetType(IntPtr)}, Nothing) _
+                     .Invoke(Nothing, {openForm.Handle, [Enum].ToObject(msgType, &H12), IntPtr.Zero, IntPtr.Zero})
+                Exit Sub
+            End If
+        Next
+    End Sub
+
 End Module
