@@ -110,7 +110,8 @@ Partial Public Class ChartPageForm
             chart(roop) = IJ.Chart((page * 4) + roop)
             Birth(roop) = IJ.Birth((page * 4) + roop)
             suname(roop) = IJ.suName((page * 4) + roop)
-            BSCODE(roop) = IJ.BScode((page * 4) + roop)
+            ' The care search leaves BScode unset: the ward is then the chart's admission's.
+            BSCODE(roop) = If(IJ.BScode Is Nothing, bsCodeSeek(chart(roop)), IJ.BScode((page * 4) + roop))
 
             ''여기서 환자명을 왼쪽이는 *달아서 표시 
             lBirth_1(roop).Font = New Font("나눔스퀘어", 35, FontStyle.Bold)

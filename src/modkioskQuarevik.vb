@@ -237,6 +237,13 @@ Public Module modkioskQuarevik
                              snbmAuto, section, itAuto, chart).Rows(0)("seq"))
     End Function
 
+    ''' <summary>The ward and room code (it_bscode) of the chart's latest admission; "" when it has none.</summary>
+    Public Function bsCodeSeek(ByVal chart As String) As String
+        Dim dt As DataTable = kibQuery(" SELECT it_bscode FROM it WHERE it_chart = @p0 AND it_gubun <> '2' ORDER BY it_auto DESC LIMIT 1 ", chart)
+        If dt.Rows.Count = 0 Then Return ""
+        Return dt.Rows(0)("it_bscode") & ""
+    End Function
+
     ''' <summary>The closing group (마감구분) of a payment day: "1" for a weekday, "2" for a Saturday or Sunday.</summary>
     Public Function magamGubunSetting(ByVal saup As String, ByVal ymd As String) As String
         Dim d As Date = Date.ParseExact(ymd, "yyyyMMdd", Nothing)
