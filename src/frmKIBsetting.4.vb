@@ -49,6 +49,24 @@ Partial Public Class frmKIBsetting
         End Using
     End Sub
 
+    ''' <summary>Once the operator confirms on frmCCpopup, cancels the selected kiosk's latest card payment through the accounting component.</summary>
+    Private Sub btnCardCancel_Click(sender As Object, e As EventArgs) Handles btnCardCancel.Click
+        Dim popup As New frmCCpopup
+        popup.btnCancelYes.Visible = True
+        popup.btnCancelNo.Visible = True
+        popup.ShowDialog()
+        DialogLoopEnd(Me)
+        If popup.CancelChk Then
+            Dim cls As Object = DllReflection("pelnodexAccounting.dll", "clsBill")
+            If cls.cardCancel(myCon, WSREC, KioskCom & "") Then
+                Msg("카드 결제가 취소되었습니다.", MessageBoxButtons.OK, 1, "")
+            Else
+                Msg("취소할 카드 결제가 없습니다.", MessageBoxButtons.OK, 1, "")
+            End If
+        End If
+        popup.Dispose()
+    End Sub
+
     ''' <summary>Opens the kiosk of the selected computer.</summary>
     Private Sub btnOpen_Click(sender As Object, e As EventArgs) Handles btnOpen.Click
         Dim kiosk As New clsKioskQuarevik

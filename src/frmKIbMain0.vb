@@ -276,6 +276,7 @@ Public Class frmKIbMain0
             .Parent = Nothing : .TopLevel = True
             .ShowDialog()
         End With
+        DialogLoopEnd(Me)
         pnl_main.Controls.Remove(openPnl)
         txtInput1.Text = ""
         txtInput2.Text = ""

@@ -20,13 +20,15 @@ Module modTimer
     End Sub
 
     ''' <summary>
-    ''' Under Mono a dialog that is disposed while a dialog it opened is running keeps its own loop
-    ''' waiting for a quit message, which the dialog above took. Called once that dialog has returned:
-    ''' if frm was disposed meanwhile, its loop gets the quit message again.
+    ''' Called where a dialog that frm opened has returned. Under Mono a dialog that ends by Hide or
+    ''' Dispose leaves the form below it disabled, so frm is enabled again; and a dialog disposed while a
+    ''' dialog it opened was running keeps its own loop waiting for a quit message, which the dialog above
+    ''' took, so a disposed frm's loop gets the quit message again.
     ''' </summary>
     Friend Sub DialogLoopEnd(ByVal frm As Form)
         Dim xplat As Type = GetType(Form).Assembly.GetType("System.Windows.Forms.XplatUI")
         Dim msgType As Type = GetType(Form).Assembly.GetType("System.Windows.Forms.Msg")
+        If Not frm.IsDisposed Then frm.Enabled = True
         If Not frm.IsDisposed Or xplat Is Nothing Then Exit Sub
         For Each openForm As Form In Application.OpenForms
             If openForm.IsHandleCreated Then

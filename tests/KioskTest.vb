@@ -34,6 +34,7 @@ Public MustInherit Class KioskTest
             Call New MySqlScript(myCon, File.ReadAllText(Path.Combine(Root, f))).Execute()
         Next
         WSREC = New wsRecord With {.DBDir = "garrono_test", .Setup99 = "NNY", .Setup237 = "H", .Setup251 = "N"}
+        BasePath = Path.GetDirectoryName(GetType(KioskTest).Assembly.Location)
         MsgAnswer = DialogResult.OK
         LastMsg = ""
         modTimer.NowFormIndex = 0

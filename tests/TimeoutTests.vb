@@ -17,7 +17,7 @@ Public Class TimeoutTests
         Assert.Equal({"60,000"}, seen)
         Assert.True(main0.pnl_kioskMain.Visible)
         Assert.Empty(Application.OpenForms.Cast(Of Form).Where(Function(f) f.Name.StartsWith("FF")))
-        Assert.True(main0.Timer_Ad.Enabled)
+        Assert.True(main0.Timer_Ad.Enabled And main0.Enabled)
     End Sub
 
 End Class
