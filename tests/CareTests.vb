@@ -2,12 +2,6 @@
 Public Class CareTests
     Inherits KioskTest
 
-    Private Function StartKiosk() As frmKIbMain0
-        SaveKiosk("KIOSK01", 0)
-        Call New clsKioskQuarevik().KioskShow(User, "KIOSK01")
-        Return OpenForm(Of frmKIbMain0)()
-    End Function
-
     Private Function OpenCare() As KioskHomeForm
         Dim care As New KioskHomeForm
         With care

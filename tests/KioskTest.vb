@@ -72,6 +72,13 @@ Public MustInherit Class KioskTest
              com, png, mainAd, videoPath, webPath, bonin)
     End Sub
 
+    ''' <summary>The start screen of KIOSK01 (no ad), as KioskShow opens it.</summary>
+    Protected Function StartKiosk() As frmKIbMain0
+        SaveKiosk("KIOSK01", 0)
+        Call New clsKioskQuarevik().KioskShow(User, "KIOSK01")
+        Return OpenForm(Of frmKIbMain0)()
+    End Function
+
     ''' <summary>Each time a form the predicate picks is shown (in a modal loop), answer runs on it once.</summary>
     Protected Sub WhenShown(predicate As Func(Of Form, Boolean), answer As Action(Of Form))
         Dim seen As New HashSet(Of Form)

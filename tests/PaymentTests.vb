@@ -2,12 +2,6 @@
 Public Class PaymentTests
     Inherits KioskTest
 
-    Private Function StartKiosk() As frmKIbMain0
-        SaveKiosk("KIOSK01", 0)
-        Call New clsKioskQuarevik().KioskShow(User, "KIOSK01")
-        Return OpenForm(Of frmKIbMain0)()
-    End Function
-
     ''' <summary>홍길동's payment screen (open bills of 10,000, 20,000 and 30,000) as a search slot opens it.</summary>
     Private Function OpenPayment() As PaymentForm
         Dim pay As New PaymentForm

@@ -2,12 +2,6 @@
 Public Class SearchTests
     Inherits KioskTest
 
-    Private Function StartKiosk() As frmKIbMain0
-        SaveKiosk("KIOSK01", 0)
-        Call New clsKioskQuarevik().KioskShow(User, "KIOSK01")
-        Return OpenForm(Of frmKIbMain0)()
-    End Function
-
     ''' <summary>The slots the page shows: "name ward chart".</summary>
     Private Shared Function Slots(f As ChartPageForm) As List(Of String)
         Dim panels = {f.ButtonPanel1, f.ButtonPanel2, f.ButtonPanel3, f.ButtonPanel4}

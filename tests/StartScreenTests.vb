@@ -62,9 +62,7 @@ Public Class StartScreenTests
 
     <Fact>
     Public Sub ExitClosesTheKioskOnlyOnTheAdministratorCode()
-        SaveKiosk("KIOSK01", 0)
-        Call New clsKioskQuarevik().KioskShow(User, "KIOSK01")
-        Dim main0 = OpenForm(Of frmKIbMain0)()
+        Dim main0 = StartKiosk()
         main0.ExitCheck("1234")
         Assert.Equal("관리자 코드가 일치하지 않습니다.", LastMsg)
         Assert.False(main0.IsDisposed)
