@@ -110,28 +110,26 @@ Public Module modkioskQuarevik
         My_EXECUTE(myCon, sSql, WSREC.DBDir)
     End Sub
 
-    ''' <summary>Runs the kiosk's own SQL with its values as the parameters @p0, @p1, ... on myCon.</summary>
-    Friend Function kibQuery(ByVal sql As String, ParamArray values() As Object) As DataTable
+    ''' <summary>The kiosk's own SQL on myCon, in the HIS database, with its values as the parameters @p0, @p1, ...</summary>
+    Private Function kibCommand(ByVal sql As String, ByVal values() As Object) As MySqlCommand
         If myCon.Database <> WSREC.DBDir Then myCon.ChangeDatabase(WSREC.DBDir)
-        Using cmd As New MySqlCommand(sql, myCon)
-            For i As Integer = 0 To values.Length - 1
-                cmd.Parameters.AddWithValue("@p" & i, values(i))
-            Next
-            Dim dt As New DataTable
-            Using da As New MySqlDataAdapter(cmd)
-                da.Fill(dt)
-            End Using
-            Return dt
-        End Using
+        Dim cmd As New MySqlCommand(sql, myCon)
+        For i As Integer = 0 To values.Length - 1
+            cmd.Parameters.AddWithValue("@p" & i, values(i))
+        Next
+        Return cmd
     End Function
 
-    ''' <summary>Runs the kiosk's own statement with its values as the parameters @p0, @p1, ... on myCon.</summary>
+    Friend Function kibQuery(ByVal sql As String, ParamArray values() As Object) As DataTable
+        Dim dt As New DataTable
+        Using cmd As MySqlCommand = kibCommand(sql, values), da As New MySqlDataAdapter(cmd)
+            da.Fill(dt)
+        End Using
+        Return dt
+    End Function
+
     Friend Sub kibExecute(ByVal sql As String, ParamArray values() As Object)
-        If myCon.Database <> WSREC.DBDir Then myCon.ChangeDatabase(WSREC.DBDir)
-        Using cmd As New MySqlCommand(sql, myCon)
-            For i As Integer = 0 To values.Length - 1
-                cmd.Parameters.AddWithValue("@p" & i, values(i))
-            Next
+        Using cmd As MySqlCommand = kibCommand(sql, values)
             cmd.ExecuteNonQuery()
         End Using
     End Sub
