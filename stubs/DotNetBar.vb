@@ -1,7 +1,6 @@
 ' Stand-in for DevComponents DotNetBar (commercial WinForms controls, not served by any registry).
 ' Each control derives from the WinForms control it extends and adds only the members the kiosk's
 ' forms call; the colours the designer sets are shown through the WinForms properties.
-Imports System.ComponentModel
 
 Namespace DevComponents.DotNetBar
 
@@ -107,23 +106,9 @@ Namespace DevComponents.DotNetBar
             Style = New ItemStyle(Me)
             VScrollBar = New PanelScrollBar(Me)
         End Sub
-        <Browsable(True)> Public Overrides Property Text As String
-            Get
-                Return MyBase.Text
-            End Get
-            Set(value As String)
-                MyBase.Text = value
-                Invalidate()
-            End Set
-        End Property
         Protected Overrides Sub OnPaint(e As PaintEventArgs)
             MyBase.OnPaint(e)
             If Style.Border <> eBorderType.None Then ControlPaint.DrawBorder(e.Graphics, ClientRectangle, If(Style.BorderColor.Color.IsEmpty, Color.Gray, Style.BorderColor.Color), ButtonBorderStyle.Solid)
-            If Text <> "" Then
-                Using f As New StringFormat With {.Alignment = Style.Alignment, .LineAlignment = StringAlignment.Center}, b As New SolidBrush(ForeColor)
-                    e.Graphics.DrawString(Text, Font, b, ClientRectangle, f)
-                End Using
-            End If
         End Sub
     End Class
 

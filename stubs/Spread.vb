@@ -95,9 +95,6 @@ Namespace FarPoint.Win.Spread
                 If (key >> 20) >= rowCount Then cells.Remove(key)
             Next
         End Sub
-        Friend Sub Clear()
-            cells.Clear()
-        End Sub
     End Class
 
     Public Class ColumnCollection
