@@ -237,6 +237,11 @@ Partial Public Class frmKIBsetting
         chkSearch02.Checked = False
         chkSearch03.Checked = False
         cmbBaudrate.SelectedIndex = 0
+        txtMCode.Text = ""
+        cmbPort.SelectedIndex = 3
+        LogoExist = False
+        AdAllimgExist1 = False : AdAllimgExist2 = False : AdAllimgExist3 = False : AdAllimgExist4 = False : AdAllimgExist5 = False
+        AdHalfimgExist1 = False : AdHalfimgExist2 = False : AdHalfimgExist3 = False : AdHalfimgExist4 = False : AdHalfimgExist5 = False
     End Sub
     '
     Private Sub btnExit_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnExit.Click

@@ -182,9 +182,15 @@ Namespace DevComponents.DotNetBar.Controls
         Public Property PreventEnterBeep As Boolean
     End Class
 
+    ''' <summary>A combo box that draws its items' text itself, as it does when the designer sets DrawMode to OwnerDrawFixed.</summary>
     Public Class ComboBoxEx
         Inherits ComboBox
         Public Property Style As eDotNetBarStyle
+        Protected Overrides Sub OnDrawItem(e As DrawItemEventArgs)
+            e.DrawBackground()
+            If e.Index >= 0 Then TextRenderer.DrawText(e.Graphics, GetItemText(Items(e.Index)), e.Font, e.Bounds, e.ForeColor, TextFormatFlags.Left Or TextFormatFlags.VerticalCenter)
+            MyBase.OnDrawItem(e)
+        End Sub
     End Class
 
     Public Class CheckBoxXChangeEventArgs

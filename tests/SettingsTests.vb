@@ -64,6 +64,22 @@ Public Class SettingsTests
     End Sub
 
     <Fact>
+    Public Sub APicturePickedForOneComputerIsNotSavedForTheNext()
+        Dim frm = OpenSettings()
+        frm.cmbKiosk.SelectedItem = "KIOSK01"
+        frm.pb_all01.Image = New Bitmap(8, 8)
+        frm.AdAllimgExist1 = True
+        frm.txtMCode.Text = "5555"
+        frm.cmbKiosk.SelectedItem = "KIOSK02"
+        frm.chkSearch01.Checked = True
+        frm.chkSearch02.Checked = True
+        frm.btnSave.PerformClick()
+        Assert.Equal("키오스크 설정이 저장되었습니다.", LastMsg)
+        Assert.Equal(0L, CLng(Scalar("SELECT LENGTH(kib_adall_img01) FROM kioskQuarevik WHERE kib_com = 'KIOSK02'")))
+        Assert.Equal("1234", Scalar("SELECT kib_mcode FROM kioskQuarevik WHERE kib_com = 'KIOSK02'"))
+    End Sub
+
+    <Fact>
     Public Sub SaveRefusesIncompleteSettings()
         Dim frm = OpenSettings()
         frm.cmbKiosk.SelectedItem = "KIOSK01"
