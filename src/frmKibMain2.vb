@@ -1,5 +1,5 @@
 ''' <summary>
-''' The start screen with the ad on the lower half (kib_mainad 2, 4 and 6): VideoAd 0 turns the pictures
+''' The start screen with the ad at the top (kib_mainad 2, 4 and 6): VideoAd 0 turns the pictures
 ''' with Timer_AdChg, 1 plays VideoPath in amp_ad at VideoVol, 2 shows WebPath (a YouTube link) in WB1.
 ''' btnExit2 is the exit of the picture and video layouts, btnExit3 of the web layout.
 ''' </summary>
@@ -14,7 +14,7 @@ Public Class frmKibMain2
         adTimer = Timer_AdChg
         btnExit.Visible = False
         For Each btn As Button In New Button() {btnExit2, btnExit3}
-            btn.SetBounds(1000, 0, 80, 40)
+            btn.SetBounds(1040, 0, 40, 40)
             btn.Text = "종료"
             pnl_kioskMain.Controls.Add(btn)
             btn.BringToFront()

@@ -6,6 +6,11 @@ Public Class frmKibMain3
 
     Public Sub New()
         adTimer = Timer_Ad2Chg
+        ' The way in moves up into the ad's place above, and the ad to the bottom of the screen.
+        For Each c As Control In pnl_kioskMain.Controls
+            If c.Top > pnlAd.Bottom Then c.Top -= pnlAd.Bottom - pnlAd.Top
+        Next
+        pnlAd.Top = ClientSize.Height - pnlAd.Height
     End Sub
 
     Protected Overrides Sub AdStart()
