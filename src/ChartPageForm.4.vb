@@ -2,7 +2,7 @@ Partial Public Class ChartPageForm
     Inherits System.Windows.Forms.Form
     Implements ITimer
 
-    Private Sub ChartPageForm_Activated(sender As Object, e As EventArgs) Handles Me.Activated
+    Private Sub ChartPageForm_Activated(sender As Object, e As EventArgs) Handles Me.Load, Me.Activated
         NowFormIndex = 5
     End Sub
 

@@ -9,7 +9,7 @@ Partial Public Class KioskHomeForm
         _currentUser = Public_Main.cUsrR
     End Sub
 
-    Private Sub KioskHomeForm_Activated(sender As Object, e As EventArgs) Handles Me.Activated
+    Private Sub KioskHomeForm_Activated(sender As Object, e As EventArgs) Handles Me.Load, Me.Activated
         NowFormIndex = 10
     End Sub
 

@@ -20,4 +20,15 @@ Public Class TimeoutTests
         Assert.True(main0.Timer_Ad.Enabled And main0.Enabled)
     End Sub
 
+    <Fact>
+    Public Sub TimeoutOnThePatientListBringsBackTheStartScreen()
+        Dim main0 = StartKiosk()
+        Dim deadline As Date = Now.AddSeconds(10)
+        WhenShown(Function(f) f.Name = "FF5", Sub(f) modTimer.Count = 1)
+        WhenShown(Function(f) f.Name = "FF5" AndAlso Now > deadline, Sub(f) f.Dispose())
+        main0.PatientSearch("00000007", 0, 0)
+        Assert.True(Now < deadline)
+        Assert.True(main0.pnl_kioskMain.Visible)
+    End Sub
+
 End Class
