@@ -90,6 +90,10 @@ Partial Public Class KioskHomeForm
             ' Rows are walked from the last to the first, so the bottom rows are paid off first
             ' and any shortfall lands on the upper rows. Unchecked types count as 0 for each row.
             For Row = (.RowCount - 1) To 0 Step -1
+                ' A new spread starts from empty card amounts, so nothing of an earlier one remains.
+                .Cells(Row, .Columns("간병비카드금액").Index).Value = ""
+                .Cells(Row, .Columns("위생품카드금액").Index).Value = ""
+                .Cells(Row, .Columns("기타카드금액").Index).Value = ""
                 If chkCare01 = 1 Then
                     carePrice = Val(Replace(.Cells(Row, .Columns("간병비미납금액").Index).Value, ",", ""))
                 Else
@@ -328,6 +332,8 @@ Partial Public Class KioskHomeForm
                 Else
                     ' Rows whose record cannot be re-read are skipped without a message.
                     If Not modkioskQuarevik.snbReadFromAuto(objSnbR, objSnbR.Auto) Then Continue For
+                    ' Rows the amount was not spread on are not paid: they are neither checked nor written.
+                    If tVal(.Cells(Row, .Columns("간병비카드금액").Index).Value) + tVal(.Cells(Row, .Columns("위생품카드금액").Index).Value) + tVal(.Cells(Row, .Columns("기타카드금액").Index).Value) = 0 Then Continue For
                     If clickcare = True Then
                         If vender = "" Then vender = objSnbR.Vender
                         If Trim(vender) <> "" And Trim(vender) <> Trim(objSnbR.Vender) Then

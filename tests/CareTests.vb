@@ -15,13 +15,17 @@ Public Class CareTests
         Return care
     End Function
 
-    Private Shared Sub Type(care As KioskHomeForm, digits As String)
+    ''' <summary>Deletes what the amount box holds, types the digits on the keypad and, unless input is False, presses the input key.</summary>
+    Private Shared Sub Type(care As KioskHomeForm, digits As String, Optional input As Boolean = True)
+        While care.txtKumak.Text <> ""
+            care.KeypadDeleteButton.PerformClick()
+        End While
         Dim keys = {care.KeypadButton0, care.KeypadButton1, care.KeypadButton2, care.Key3Button, care.KeypadButton4, care.KeypadButton5,
                     care.KeypadButton6, care.KeypadButton7, care.KeypadButton8, care.KeypadButton9}
         For Each c As Char In digits
             keys(AscW(c) - AscW("0"c)).PerformClick()
         Next
-        care.KeypadInputButton.PerformClick()
+        If input Then care.KeypadInputButton.PerformClick()
     End Sub
 
     <Fact>
@@ -59,21 +63,40 @@ Public Class CareTests
         End With
         Assert.Equal("50,000", care.lblMiRestChong.Text)
 
-        Type(care, "0")
+        Type(care, "90000")
         Assert.Equal("수납금액이 미납금액보다 더 큽니다.!!", LastMsg)
         Assert.Equal("", care.txtKumak.Text)
     End Sub
 
     <Fact>
-    Public Sub ACarePaymentIsRefusedWithTheReasonShown()
+    Public Sub ASecondAmountIsPaidInPlaceOfTheFirst()
         Dim care = OpenCare()
+        WhenShown(Function(f) TypeOf f Is CardPaymentForm, Sub(f) f.Dispose())
+        Type(care, "40000")
+        Type(care, "10000")
+        care.btnSunap.PerformClick()
+        Assert.Equal("13:10000", Scalar("SELECT GROUP_CONCAT(CONCAT_WS(':', snbl_snbauto, snbl_caretotal)) FROM snbatchlist WHERE snbl_section = '1'"))
+    End Sub
+
+    <Fact>
+    Public Sub OnlyTheRowsAnAmountIsSpreadOnArePaidOrRefused()
+        Dim care = OpenCare()
+        WhenShown(Function(f) TypeOf f Is CardPaymentForm, Sub(f) f.Dispose())
         care.btnSunap.PerformClick()
         Assert.Equal("수납할 금액을 입력해 주세요!!", LastMsg)
+        Type(care, "5000", False)
+        care.btnSunap.PerformClick()
+        Assert.Equal("수납할 금액이 없습니다.!!", LastMsg)
+
+        ' Bills 11 and 12 are vendor A's, bill 13 (the bottom row) vendor B's.
         WSREC.Setup251 = "Y"
-        Type(care, "10000")
+        Type(care, "30000")
         care.btnSunap.PerformClick()
         Assert.Equal("수납하실 환자의 거래처의 정보가 2개 이상 선택되었습니다. 하나의 거래처만 선택해 주세요.", LastMsg)
         Assert.Equal(0L, CLng(Scalar("SELECT COUNT(*) FROM snbatchlist")))
+        Type(care, "10000")
+        care.btnSunap.PerformClick()
+        Assert.Equal(1L, CLng(Scalar("SELECT COUNT(*) FROM snbatchlist")))
     End Sub
 
 End Class
