@@ -46,8 +46,19 @@ Namespace FarPoint.Win.Spread
         Public Property Parent As String
     End Class
 
+    ''' <summary>A cell; setting its Value repaints the grid that holds it.</summary>
     Public Class Cell
+        Friend Changed As Action
+        Private _value As Object
         Public Property Value As Object
+            Get
+                Return _value
+            End Get
+            Set(value As Object)
+                _value = value
+                If Changed IsNot Nothing Then Changed()
+            End Set
+        End Property
         Public Property Tag As Object
         Public Property Font As Font
         Public Property Locked As Boolean
@@ -75,6 +86,7 @@ Namespace FarPoint.Win.Spread
 
     Public Class CellCollection
         Private ReadOnly cells As New Dictionary(Of Long, Cell)
+        Friend Changed As Action
         Default Public ReadOnly Property Item(row As Integer, column As Integer) As Cell
             Get
                 Return [Get](row, column)
@@ -82,7 +94,7 @@ Namespace FarPoint.Win.Spread
         End Property
         Public Function [Get](row As Integer, column As Integer) As Cell
             Dim key As Long = CLng(row) << 20 Or column
-            If Not cells.ContainsKey(key) Then cells(key) = New Cell
+            If Not cells.ContainsKey(key) Then cells(key) = New Cell With {.Changed = Changed}
             Return cells(key)
         End Function
         Friend Function Find(row As Integer, column As Integer) As Cell
@@ -191,7 +203,7 @@ Namespace FarPoint.Win.Spread
 
         Public Sub Reset()
             _rowCount = 0
-            Cells = New CellCollection
+            Cells = New CellCollection With {.Changed = AddressOf Refresh}
             Columns = New ColumnCollection
             Rows = New RowCollection
             ColumnHeader = New HeaderModel(Columns)
