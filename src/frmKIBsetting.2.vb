@@ -278,6 +278,7 @@ Partial Public Class frmKIBsetting
         ' The logo is cleared in the database right away, not when settings are saved.
         pb_HpLogo.Image = Nothing
         txtHpLogo.Text = ""
+        LogoExist = False
         Dim sSql As String
         ' KioskCom is escaped before it goes into the SQL text. The & "" turns Nothing into an
         ' empty string.

@@ -344,6 +344,9 @@ Partial Public Class frmKIBsetting
                     KIBstr.hpLogoByte = ImageToBytes(bmpHp, Imaging.ImageFormat.Png)
                     KIBstr.hpLogo = Blob_To_Str(KIBstr.hpLogoByte)
                     LogoExist = False
+                Else
+                    KIBstr.hpLogoByte = selectDt.Rows(0)("kib_hplogo")
+                    KIBstr.hpLogo = Blob_To_Str(KIBstr.hpLogoByte)
                 End If
             End If
 

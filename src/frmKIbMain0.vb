@@ -65,7 +65,7 @@ Public Class frmKIbMain0
             .SizeMode = PictureBoxSizeMode.Zoom
         End With
         With lblHospitalName
-            .SetBounds(220, 20, 820, 120)
+            .SetBounds(220, 20, 780, 120)
             .Font = New Font("malgungothic", 40, FontStyle.Bold)
             .TextAlign = ContentAlignment.MiddleLeft
         End With

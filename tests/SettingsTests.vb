@@ -80,6 +80,38 @@ Public Class SettingsTests
     End Sub
 
     <Fact>
+    Public Sub ALogoDeletedOrNotChangedIsSavedAsTheOneLeft()
+        ' A logo picked and deleted again on a computer with no row saves the built-in logo.
+        Dim frm = OpenSettings()
+        frm.cmbKiosk.SelectedItem = "KIOSK02"
+        frm.pb_HpLogo.Image = New Bitmap(8, 8)
+        frm.LogoExist = True
+        frm.btnHpLogoDel.PerformClick()
+        frm.chkSearch01.Checked = True
+        frm.chkSearch02.Checked = True
+        frm.btnSave.PerformClick()
+        Assert.Equal("키오스크 설정이 저장되었습니다.", LastMsg)
+        Assert.Equal(Global.garroNo.My.Resources.hplogo1.Width, LogoWidth("KIOSK02"))
+
+        ' A new logo the user does not want to change to leaves the stored one, and the rest is saved.
+        SaveKiosk("KIOSK01", 0)
+        frm.cmbKiosk.SelectedItem = "KIOSK01"
+        frm.txtHpName.Text = "새병원"
+        frm.pb_HpLogo.Image = New Bitmap(8, 8)
+        frm.LogoExist = True
+        MsgAnswer = DialogResult.No
+        frm.btnSave.PerformClick()
+        Assert.Equal(6, LogoWidth("KIOSK01"))
+        Assert.Equal("새병원", Scalar("SELECT kib_hpname FROM kioskQuarevik WHERE kib_com = 'KIOSK01'"))
+    End Sub
+
+    Private Function LogoWidth(com As String) As Integer
+        Using ms As New IO.MemoryStream(CType(Scalar("SELECT kib_hplogo FROM kioskQuarevik WHERE kib_com = @p0", com), Byte()))
+            Return New Bitmap(ms).Width
+        End Using
+    End Function
+
+    <Fact>
     Public Sub SaveRefusesIncompleteSettings()
         Dim frm = OpenSettings()
         frm.cmbKiosk.SelectedItem = "KIOSK01"
