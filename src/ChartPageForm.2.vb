@@ -58,7 +58,7 @@ Partial Public Class ChartPageForm
                  AND a.snb_dc <> '1'
                  AND c.it_gubun <> '2'
                  AND substring(b.wj_birthday, 3, 6) = '{0}'
-                 AND (replace(b.wj_hptel, '-', '') = '{1}' or replace(b.wj_hptel, ',', '') = '{2}'
+                 AND (replace(b.wj_hptel, '-', '') = '{1}' or replace(b.wj_hptel, '.', '') = '{2}'
                  or replace(d.bo_tel, '-', '') = '{3}' or replace(d.bo_tel, '.', '') = '{4}') limit 1", EscapeSql(injukinfo1Left), EscapeSql(injukinfo1Right), EscapeSql(injukinfo1Telx), EscapeSql(injukinfo1Right), EscapeSql(injukinfo1Telx))
                 Rows = My_SELECT(myCon, sql, WSREC.DBDir)
 

@@ -9,8 +9,8 @@ Imports cspVarSetup.clsVarSetup
 Public Class clsKioskQuarevik
     Public MainAD As Integer
     ''' <summary>
-    ''' KS is filled by KioskSet and read by KioskShow. It lives as long as this object, so
-    ''' values from an earlier load carry over.
+    ''' KS is filled by KioskSet and read by KioskShow. It lives as long as this object, and
+    ''' each load sets every field that KioskShow reads.
     ''' </summary>
     Dim KS As KioskQuarevikSet
     ''' <summary>
@@ -374,8 +374,8 @@ Public Class clsKioskQuarevik
                 .WebPath = dt.Rows(0).Item("kib_webpath")
 
                 Dim boninValue = dt.Rows(0).Item("kib_etc2")
-                ' When kib_etc2 matches none of these four patterns, Bonin keeps whatever
-                ' value KS already held, because KS is never reset between calls.
+                ' When kib_etc2 matches none of these four patterns, Bonin is empty, so no
+                ' value from an earlier load is kept.
                 If boninValue = "1,1,1" Then
                     .Bonin = "1"
                 ElseIf boninValue = "0,1,1" Then
@@ -384,6 +384,8 @@ Public Class clsKioskQuarevik
                     .Bonin = "3"
                 ElseIf boninValue = "1,1,0" Then
                     .Bonin = "4"
+                Else
+                    .Bonin = ""
                 End If
                 ' Only this column is joined with "" before Trim, so a NULL here becomes an
                 ' empty string.

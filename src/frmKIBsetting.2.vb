@@ -259,17 +259,17 @@ Partial Public Class frmKIBsetting
         Dim fd As OpenFileDialog = New OpenFileDialog
         fd.Filter = "PNG|*.png|JPG|*.jpg|BMP|*.bmp"
         ' The dialog result is ignored. On cancel FileName is empty, FromFile fails inside the
-        ' Try, and the previous image stays in the box.
+        ' Try, the previous image stays in the box and the logo is not marked as new.
         fd.ShowDialog()
         txtHpLogo.Text = fd.FileName
         Try
             pb_HpLogo.Image = System.Drawing.Image.FromFile(fd.FileName)
+            LogoExist = True
         Catch ex As Exception
 
         End Try
         ' img.bit takes whatever the box holds after the pick, which may be the earlier image.
         img.bit = pb_HpLogo.Image
-        LogoExist = True
 
     End Sub
     '

@@ -139,6 +139,10 @@ Partial Public Class frmKIBsetting
         Dim selectDt As DataTable
 
         KIBstr.kioskCom = cmbKiosk.SelectedItem
+        If KIBstr.kioskCom Is Nothing Then
+            Call Msg("설정 키오스크를 선택한 후 저장해 주세요!!", MessageBoxButtons.OK, 1, "")
+            Exit Sub
+        End If
         KIBstr.hpName = txtHpName.Text
         KIBstr.mPhone = txtMphone.Text
         KIBstr.mTime = txtMTime.Text
@@ -306,7 +310,7 @@ Partial Public Class frmKIBsetting
 
         ' These arrays are filled with copies of the flags, byte arrays and strings. The loops
         ' below change only the array elements, and the INSERT reads AdAllPic and adHalfPic, not
-        ' the KIBstr fields.
+        ' the KIBstr fields. The form's own flags are reset once the row is written.
         Dim AdAllimgExist() As Boolean = {AdAllimgExist1, AdAllimgExist2, AdAllimgExist3, AdAllimgExist4, AdAllimgExist5}
         Dim AdAllPicByte()() As Byte = {KIBstr.adAllPic01byte, KIBstr.adAllPic02byte, KIBstr.adAllPic03byte, KIBstr.adAllPic04byte, KIBstr.adAllPic05byte}
 
@@ -442,6 +446,8 @@ Partial Public Class frmKIBsetting
                         MySqlHelper.EscapeString(Convert.ToString(KIBstr.YongsuPort)), MySqlHelper.EscapeString(Convert.ToString(KIBstr.Bonin)), MySqlHelper.EscapeString(Convert.ToString(KIBstr.JinDetailPrt)), MySqlHelper.EscapeString(Convert.ToString(KIBstr.BaudRate)))
 
         My_EXECUTE(myCon, strSQL, WSREC.DBDir)
+        AdAllimgExist1 = False : AdAllimgExist2 = False : AdAllimgExist3 = False : AdAllimgExist4 = False : AdAllimgExist5 = False
+        AdHalfimgExist1 = False : AdHalfimgExist2 = False : AdHalfimgExist3 = False : AdHalfimgExist4 = False : AdHalfimgExist5 = False
         Call Msg("키오스크 설정이 저장되었습니다.", MessageBoxButtons.OK, 1, "")
 
         ' After saving, every running on-screen keyboard ("osk") process is closed. A process that

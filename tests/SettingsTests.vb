@@ -114,6 +114,9 @@ Public Class SettingsTests
     <Fact>
     Public Sub SaveRefusesIncompleteSettings()
         Dim frm = OpenSettings()
+        frm.btnSave.PerformClick()
+        Assert.Equal("설정 키오스크를 선택한 후 저장해 주세요!!", LastMsg)
+
         frm.cmbKiosk.SelectedItem = "KIOSK01"
         frm.chkSearch01.Checked = True
         frm.chkSearch02.Checked = True
