@@ -32,8 +32,8 @@ Partial Public Class ChartPageForm
         Dim BSCODE(3) As String
         Dim DT As DataTable
 
-        Dim lBirth_1 As DevComponents.DotNetBar.LabelX() = {lblName1, lblName2, lblName3, lblName4}
-        Dim lName_1 As DevComponents.DotNetBar.LabelX() = {StationLabel1, StationLabel2, StationLabel3, StationLabel4}
+        Dim lblName As DevComponents.DotNetBar.LabelX() = {lblName1, lblName2, lblName3, lblName4}
+        Dim lblStation As DevComponents.DotNetBar.LabelX() = {StationLabel1, StationLabel2, StationLabel3, StationLabel4}
 
         Dim pbBirth As PictureBox() = {BirthPicture1, BirthPicture2, BirthPicture3, BirthPicture4}
         Dim pbName As PictureBox() = {NamePicture1, NamePicture2, NamePicture3, NamePicture4}
@@ -48,8 +48,8 @@ Partial Public Class ChartPageForm
         ' page. DoEvents lets each hidden slot repaint before the page is refilled.
         For i = 3 To 0 Step -1
             pnlBtn(i).Visible = False
-            lBirth_1(i).Visible = False
-            lName_1(i).Visible = False
+            lblName(i).Visible = False
+            lblStation(i).Visible = False
             lblBirth(i).Visible = False
             pbBirth(i).Visible = False
             pbName(i).Visible = False
@@ -95,102 +95,102 @@ Partial Public Class ChartPageForm
             btnUp.Visible = True
         End If
 
-        For roop = 0 To Group_count - 1
-            btn(roop).Image = My.Resources._898
-            pnlBtn(roop).Visible = True
-            lBirth_1(roop).Visible = True
-            lName_1(roop).Visible = True
-            lblBirth(roop).Visible = True
-            pbBirth(roop).Visible = True
-            pbName(roop).Visible = True
-            pnlChart(roop).Visible = True
-            lblChart(roop).Visible = True
+        For slot = 0 To Group_count - 1
+            btn(slot).Image = My.Resources._898
+            pnlBtn(slot).Visible = True
+            lblName(slot).Visible = True
+            lblStation(slot).Visible = True
+            lblBirth(slot).Visible = True
+            pbBirth(slot).Visible = True
+            pbName(slot).Visible = True
+            pnlChart(slot).Visible = True
+            lblChart(slot).Visible = True
 
             ' Entry index is page * 4 + slot. For example, page 1, slot 2 reads entry 6.
-            chart(roop) = IJ.Chart((page * 4) + roop)
-            Birth(roop) = IJ.Birth((page * 4) + roop)
-            suname(roop) = IJ.suName((page * 4) + roop)
+            chart(slot) = IJ.Chart((page * 4) + slot)
+            Birth(slot) = IJ.Birth((page * 4) + slot)
+            suname(slot) = IJ.suName((page * 4) + slot)
             ' The care search leaves BScode unset: the ward is then the chart's admission's.
-            BSCODE(roop) = If(IJ.BScode Is Nothing, bsCodeSeek(chart(roop)), IJ.BScode((page * 4) + roop))
+            BSCODE(slot) = If(IJ.BScode Is Nothing, bsCodeSeek(chart(slot)), IJ.BScode((page * 4) + slot))
 
             ''여기서 환자명을 왼쪽이는 *달아서 표시 
-            lBirth_1(roop).Font = New Font("나눔스퀘어", 35, FontStyle.Bold)
-            lBirth_1(roop).ForeColor = System.Drawing.Color.FromArgb(44, 77, 128)
+            lblName(slot).Font = New Font("나눔스퀘어", 35, FontStyle.Bold)
+            lblName(slot).ForeColor = System.Drawing.Color.FromArgb(44, 77, 128)
             ' Masking is applied only when pboho is 0. It keeps the first character, puts "*" in
             ' place of the second and keeps the rest, so "홍길동" becomes "홍*동". A two-character name
             ' shows only its first character and "*".
             If Public_Main.pboho = 0 Then
-                lBirth_1(roop).Text = Strings.Left(suname(roop), 1) & "*" & Mid(suname(roop), 3)
+                lblName(slot).Text = Strings.Left(suname(slot), 1) & "*" & Mid(suname(slot), 3)
             Else
-                lBirth_1(roop).Text = suname(roop)
+                lblName(slot).Text = suname(slot)
             End If
 
 
-            lName_1(roop).Font = New Font("malgungothic", 30, FontStyle.Bold)
-            lName_1(roop).ForeColor = System.Drawing.Color.FromArgb(78, 125, 37)
+            lblStation(slot).Font = New Font("malgungothic", 30, FontStyle.Bold)
+            lblStation(slot).ForeColor = System.Drawing.Color.FromArgb(78, 125, 37)
             ' The first 3 characters of BSCODE are the station key. Backslashes and quotes are
             ' doubled so they stay inside the MySQL string literal.
-            sSQL = String.Format(" SELECT bsb_stationname FROM bsbase WHERE bsb_station = '{0}' ", Replace(Replace(Strings.Left(BSCODE(roop), 3), "\", "\\"), "'", "''"))
+            sSQL = String.Format(" SELECT bsb_stationname FROM bsbase WHERE bsb_station = '{0}' ", Replace(Replace(Strings.Left(BSCODE(slot), 3), "\", "\\"), "'", "''"))
             DT = My_SELECT(myCon, sSQL, WSREC.DBDir)
 
 
             ' Rows(0) expects a matching bsbase row. An empty result throws here. If the 4th
             ' character is "0", the room is characters 5 to 7, so "XXX0512" shows "512호실".
             ' Otherwise it is characters 4 to 7, so "XXX1205" shows "1205호실".
-            If Mid(BSCODE(roop), 4, 1) = "0" Then
-                lName_1(roop).Text = DT.Rows(0)("bsb_stationname") & " " & Mid(BSCODE(roop), 5, 3) & "호실"
+            If Mid(BSCODE(slot), 4, 1) = "0" Then
+                lblStation(slot).Text = DT.Rows(0)("bsb_stationname") & " " & Mid(BSCODE(slot), 5, 3) & "호실"
             Else
-                lName_1(roop).Text = DT.Rows(0)("bsb_stationname") & " " & Mid(BSCODE(roop), 4, 4) & "호실"
+                lblStation(slot).Text = DT.Rows(0)("bsb_stationname") & " " & Mid(BSCODE(slot), 4, 4) & "호실"
             End If
 
-            lblChart(roop).Font = New Font("malgungothic", 15, FontStyle.Regular)
-            lblChart(roop).ForeColor = System.Drawing.Color.FromArgb(38, 38, 38)
-            lblChart(roop).Text = "차트번호 : " & chart(roop)
+            lblChart(slot).Font = New Font("malgungothic", 15, FontStyle.Regular)
+            lblChart(slot).ForeColor = System.Drawing.Color.FromArgb(38, 38, 38)
+            lblChart(slot).Text = "차트번호 : " & chart(slot)
 
-            pbName(roop).Image = My.Resources._83x65_1
-            pbBirth(roop).Image = My.Resources.YS_birth00
+            pbName(slot).Image = My.Resources._83x65_1
+            pbBirth(slot).Image = My.Resources.YS_birth00
 
-            lblBirth(roop).Font = New Font("나눔스퀘어", 27, FontStyle.Bold)
-            lblBirth(roop).ForeColor = System.Drawing.Color.FromArgb(38, 38, 38)
+            lblBirth(slot).Font = New Font("나눔스퀘어", 27, FontStyle.Bold)
+            lblBirth(slot).ForeColor = System.Drawing.Color.FromArgb(38, 38, 38)
             ' Birth is read as YYYYMMDD. For example, "19800315" becomes "1980년 03월 15일".
-            lblBirth(roop).Text = Strings.Left(Birth(roop), 4) & "년 " & Mid(Birth(roop), 5, 2) & "월 " & Mid(Birth(roop), 7, 2) & "일"
+            lblBirth(slot).Text = Strings.Left(Birth(slot), 4) & "년 " & Mid(Birth(slot), 5, 2) & "월 " & Mid(Birth(slot), 7, 2) & "일"
 
 
             ' Every part of a slot is wired to the same handler, so a touch anywhere on the entry
             ' selects that slot.
-            Select Case roop
+            Select Case slot
                 Case 0
-                    AddHandler btn(roop).Click, AddressOf OnSlotClick0
-                    AddHandler lBirth_1(roop).Click, AddressOf OnSlotClick0
-                    AddHandler lblChart(roop).Click, AddressOf OnSlotClick0
-                    AddHandler pbName(roop).Click, AddressOf OnSlotClick0
-                    AddHandler pbBirth(roop).Click, AddressOf OnSlotClick0
-                    AddHandler lblBirth(roop).Click, AddressOf OnSlotClick0
-                    AddHandler lName_1(roop).Click, AddressOf OnSlotClick0
+                    AddHandler btn(slot).Click, AddressOf OnSlotClick0
+                    AddHandler lblName(slot).Click, AddressOf OnSlotClick0
+                    AddHandler lblChart(slot).Click, AddressOf OnSlotClick0
+                    AddHandler pbName(slot).Click, AddressOf OnSlotClick0
+                    AddHandler pbBirth(slot).Click, AddressOf OnSlotClick0
+                    AddHandler lblBirth(slot).Click, AddressOf OnSlotClick0
+                    AddHandler lblStation(slot).Click, AddressOf OnSlotClick0
                 Case 1
-                    AddHandler btn(roop).Click, AddressOf OnSlotClick1
-                    AddHandler lBirth_1(roop).Click, AddressOf OnSlotClick1
-                    AddHandler lblChart(roop).Click, AddressOf OnSlotClick1
-                    AddHandler pbName(roop).Click, AddressOf OnSlotClick1
-                    AddHandler pbBirth(roop).Click, AddressOf OnSlotClick1
-                    AddHandler lblBirth(roop).Click, AddressOf OnSlotClick1
-                    AddHandler lName_1(roop).Click, AddressOf OnSlotClick1
+                    AddHandler btn(slot).Click, AddressOf OnSlotClick1
+                    AddHandler lblName(slot).Click, AddressOf OnSlotClick1
+                    AddHandler lblChart(slot).Click, AddressOf OnSlotClick1
+                    AddHandler pbName(slot).Click, AddressOf OnSlotClick1
+                    AddHandler pbBirth(slot).Click, AddressOf OnSlotClick1
+                    AddHandler lblBirth(slot).Click, AddressOf OnSlotClick1
+                    AddHandler lblStation(slot).Click, AddressOf OnSlotClick1
                 Case 2
-                    AddHandler btn(roop).Click, AddressOf OnSlotClick2
-                    AddHandler lBirth_1(roop).Click, AddressOf OnSlotClick2
-                    AddHandler lblChart(roop).Click, AddressOf OnSlotClick2
-                    AddHandler pbName(roop).Click, AddressOf OnSlotClick2
-                    AddHandler pbBirth(roop).Click, AddressOf OnSlotClick2
-                    AddHandler lblBirth(roop).Click, AddressOf OnSlotClick2
-                    AddHandler lName_1(roop).Click, AddressOf OnSlotClick2
+                    AddHandler btn(slot).Click, AddressOf OnSlotClick2
+                    AddHandler lblName(slot).Click, AddressOf OnSlotClick2
+                    AddHandler lblChart(slot).Click, AddressOf OnSlotClick2
+                    AddHandler pbName(slot).Click, AddressOf OnSlotClick2
+                    AddHandler pbBirth(slot).Click, AddressOf OnSlotClick2
+                    AddHandler lblBirth(slot).Click, AddressOf OnSlotClick2
+                    AddHandler lblStation(slot).Click, AddressOf OnSlotClick2
                 Case 3
-                    AddHandler btn(roop).Click, AddressOf OnSlotClick3
-                    AddHandler lBirth_1(roop).Click, AddressOf OnSlotClick3
-                    AddHandler lblChart(roop).Click, AddressOf OnSlotClick3
-                    AddHandler pbName(roop).Click, AddressOf OnSlotClick3
-                    AddHandler pbBirth(roop).Click, AddressOf OnSlotClick3
-                    AddHandler lblBirth(roop).Click, AddressOf OnSlotClick3
-                    AddHandler lName_1(roop).Click, AddressOf OnSlotClick3
+                    AddHandler btn(slot).Click, AddressOf OnSlotClick3
+                    AddHandler lblName(slot).Click, AddressOf OnSlotClick3
+                    AddHandler lblChart(slot).Click, AddressOf OnSlotClick3
+                    AddHandler pbName(slot).Click, AddressOf OnSlotClick3
+                    AddHandler pbBirth(slot).Click, AddressOf OnSlotClick3
+                    AddHandler lblBirth(slot).Click, AddressOf OnSlotClick3
+                    AddHandler lblStation(slot).Click, AddressOf OnSlotClick3
             End Select
         Next
 
@@ -234,20 +234,14 @@ Partial Public Class ChartPageForm
     ''' slot's labels.
     ''' </summary>
     Private Sub btnNC_Click(sender As Object, e As EventArgs, clickc As Integer)
-        Dim btn As myButton() = {ButtonSlot1, ButtonSlot2, ButtonSlot3, ButtonSlot4}
-
-        Dim lName_1 As DevComponents.DotNetBar.LabelX() = {lblName1, lblName2, lblName3, lblName4}
-
-        Dim pbBirth As PictureBox() = {BirthPicture1, BirthPicture2, BirthPicture3, BirthPicture4}
-        Dim pbName As PictureBox() = {NamePicture1, NamePicture2, NamePicture3, NamePicture4}
-        Dim lblBirth As DevComponents.DotNetBar.LabelX() = {BirthLabel1, BirthLabel2, BirthLabel3, BirthLabel4}
+        Dim lblName As DevComponents.DotNetBar.LabelX() = {lblName1, lblName2, lblName3, lblName4}
         Dim lblChart As DevComponents.DotNetBar.LabelX() = {lblChart1, lblChart2, lblChart3, lblChart4}
-        Dim lbl_Bs As DevComponents.DotNetBar.LabelX() = {StationLabel1, StationLabel2, StationLabel3, StationLabel4}
+        Dim lblStation As DevComponents.DotNetBar.LabelX() = {StationLabel1, StationLabel2, StationLabel3, StationLabel4}
 
         If ServiceType = 0 Then
             ' The screen is hosted in a new panel that fills pnl_main.
             Dim openPnl As New PanelEx
-            Dim Form6 As New PaymentForm
+            Dim payForm As New PaymentForm
             Public_Main.pnl_main.controls.add(openPnl)
             openPnl.Show()
             openPnl.Dock = DockStyle.Fill
@@ -260,18 +254,18 @@ Partial Public Class ChartPageForm
             Dim Pname As String
             ' This array holds the name labels, so Pname gets the name as shown, masked when pboho
             ' is 0.
-            Pname = lName_1(clickc).Text
+            Pname = lblName(clickc).Text
 
             Dim Pbscode As String
             ' Pbscode gets the displayed ward-and-room text, not the raw code.
-            Pbscode = lbl_Bs(clickc).Text
+            Pbscode = lblStation(clickc).Text
 
-            With Form6
+            With payForm
                 ' TopLevel must be False before the form is added to the panel. WinForms refuses
                 ' to add a top-level form as a child control.
                 .TopLevel = False
                 .FormBorderStyle = FormBorderStyle.None
-                openPnl.Controls.Add(Form6)
+                openPnl.Controls.Add(payForm)
                 .Dock = DockStyle.Fill
                 .Public_Main = Public_Main
                 .BeforeInfo = 5
@@ -299,7 +293,7 @@ Partial Public Class ChartPageForm
 
         Else
             Dim openPnl As New PanelEx
-            Dim Form10 As New KioskHomeForm
+            Dim careForm As New KioskHomeForm
             Public_Main.pnl_main.controls.add(openPnl)
             openPnl.Show()
             openPnl.Dock = DockStyle.Fill
@@ -307,10 +301,10 @@ Partial Public Class ChartPageForm
             Dim patnChart As String
             patnChart = Strings.Right(lblChart(clickc).Text, 8)
 
-            With Form10
+            With careForm
                 .TopLevel = False
                 .FormBorderStyle = FormBorderStyle.None
-                openPnl.Controls.Add(Form10)
+                openPnl.Controls.Add(careForm)
                 .Dock = DockStyle.Fill
                 .Public_Main = Public_Main
                 .BeforeInfo = 5
@@ -341,9 +335,6 @@ Partial Public Class ChartPageForm
         Else
             clickOne = 0
         End If
-
-
-        clickc = 0
     End Sub
 
     ''' <summary>

@@ -43,7 +43,6 @@ Partial Public Class ChartPageForm
             ElseIf Len(injukinfo1) > 15 And Len(injukinfo1) < 18 And IsNumeric(injukinfo1) Then
                 Dim injukinfo1Left As String = Microsoft.VisualBasic.Left(injukinfo1, 6)
                 Dim injukinfo1Right As String = Mid(injukinfo1, 7)
-                Dim injukinfo1Telx As String = injukinfo1Right
                 ' MySQL SUBSTRING is 1-based, so (3, 6) drops the first two characters of
                 ' wj_birthday: a stored 19900101 is compared as 900101. For 17 digits such as
                 ' 90010101012345678, the first six (900101) are the birth date and the remaining
@@ -59,7 +58,7 @@ Partial Public Class ChartPageForm
                  AND c.it_gubun <> '2'
                  AND substring(b.wj_birthday, 3, 6) = '{0}'
                  AND (replace(b.wj_hptel, '-', '') = '{1}' or replace(b.wj_hptel, '.', '') = '{2}'
-                 or replace(d.bo_tel, '-', '') = '{3}' or replace(d.bo_tel, '.', '') = '{4}') limit 1", EscapeSql(injukinfo1Left), EscapeSql(injukinfo1Right), EscapeSql(injukinfo1Telx), EscapeSql(injukinfo1Right), EscapeSql(injukinfo1Telx))
+                 or replace(d.bo_tel, '-', '') = '{3}' or replace(d.bo_tel, '.', '') = '{4}') limit 1", EscapeSql(injukinfo1Left), EscapeSql(injukinfo1Right), EscapeSql(injukinfo1Right), EscapeSql(injukinfo1Right), EscapeSql(injukinfo1Right))
                 Rows = My_SELECT(myCon, sql, WSREC.DBDir)
 
             ElseIf Len(injukinfo1) = 8 Then

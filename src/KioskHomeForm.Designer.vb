@@ -70,7 +70,7 @@ Partial Class KioskHomeForm
         Me.KeypadPanel1 = New DevComponents.DotNetBar.PanelEx()
         Me.KeypadButton1 = New garroNo.myButton()
         Me.KeypadPanel3 = New DevComponents.DotNetBar.PanelEx()
-        Me.Key3Button = New garroNo.myButton()
+        Me.KeypadButton3 = New garroNo.myButton()
         Me.PanelEx3 = New DevComponents.DotNetBar.PanelEx()
         Me.Label1 = New System.Windows.Forms.Label()
         Me.AmountRightSpacer = New DevComponents.DotNetBar.PanelEx()
@@ -1256,7 +1256,7 @@ Partial Class KioskHomeForm
         '
         Me.KeypadPanel3.CanvasColor = System.Drawing.SystemColors.Control
         Me.KeypadPanel3.ColorSchemeStyle = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
-        Me.KeypadPanel3.Controls.Add(Me.Key3Button)
+        Me.KeypadPanel3.Controls.Add(Me.KeypadButton3)
         Me.KeypadPanel3.DisabledBackColor = System.Drawing.Color.Empty
         Me.KeypadPanel3.Dock = System.Windows.Forms.DockStyle.Right
         Me.KeypadPanel3.Location = New System.Drawing.Point(171, 0)
@@ -1270,18 +1270,18 @@ Partial Class KioskHomeForm
         Me.KeypadPanel3.Style.GradientAngle = 90
         Me.KeypadPanel3.TabIndex = 15
         '
-        'Key3Button
+        'KeypadButton3
         '
-        Me.Key3Button.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
-        Me.Key3Button.ColorTable = DevComponents.DotNetBar.eButtonColor.OrangeWithBackground
-        Me.Key3Button.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.Key3Button.Image = CType(resources.GetObject("btnkp3.Image"), System.Drawing.Image)
-        Me.Key3Button.Location = New System.Drawing.Point(0, 0)
-        Me.Key3Button.Name = "btnkp3"
-        Me.Key3Button.PressedImage = CType(resources.GetObject("btnkp3.PressedImage"), System.Drawing.Image)
-        Me.Key3Button.Size = New System.Drawing.Size(84, 62)
-        Me.Key3Button.Style = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
-        Me.Key3Button.TabIndex = 1
+        Me.KeypadButton3.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
+        Me.KeypadButton3.ColorTable = DevComponents.DotNetBar.eButtonColor.OrangeWithBackground
+        Me.KeypadButton3.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.KeypadButton3.Image = CType(resources.GetObject("btnkp3.Image"), System.Drawing.Image)
+        Me.KeypadButton3.Location = New System.Drawing.Point(0, 0)
+        Me.KeypadButton3.Name = "btnkp3"
+        Me.KeypadButton3.PressedImage = CType(resources.GetObject("btnkp3.PressedImage"), System.Drawing.Image)
+        Me.KeypadButton3.Size = New System.Drawing.Size(84, 62)
+        Me.KeypadButton3.Style = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
+        Me.KeypadButton3.TabIndex = 1
         '
         'PanelEx3
         '

@@ -6,7 +6,7 @@ Partial Public Class KioskHomeForm
     Inherits System.Windows.Forms.Form
     Implements ITimer
 
-    Private Sub btnkpinput_Click(sender As Object, e As EventArgs) Handles KeypadInputButton.Click
+    Private Sub KeypadInputButton_Click(sender As Object, e As EventArgs) Handles KeypadInputButton.Click
         ' Val on a non-numeric entry gives 0. Commas are removed before parsing and re-added by
         ' Format, e.g. 12345 shows as "12,345". The cursor is moved to the end so keypad input
         ' keeps appending.
@@ -56,8 +56,8 @@ Partial Public Class KioskHomeForm
     ''' A digit key appends its digit (the last character of its name, btnkp0 .. btnkp9) and the delete key
     ''' takes the last one off; every keypad button gives focus back to the amount box.
     ''' </summary>
-    Private Sub btnkp1_GotFocus(sender As Object, e As EventArgs) Handles KeypadButton0.Click, KeypadDeleteButton.Click, KeypadButton9.Click, KeypadButton8.Click, KeypadButton7.Click, _
-                KeypadButton5.Click, KeypadButton6.Click, KeypadButton4.Click, Key3Button.Click, KeypadButton2.Click, KeypadButton1.Click
+    Private Sub KeypadButton_Click(sender As Object, e As EventArgs) Handles KeypadButton0.Click, KeypadDeleteButton.Click, KeypadButton9.Click, KeypadButton8.Click, KeypadButton7.Click, _
+                KeypadButton5.Click, KeypadButton6.Click, KeypadButton4.Click, KeypadButton3.Click, KeypadButton2.Click, KeypadButton1.Click
         If sender Is KeypadDeleteButton Then
             If txtKumak.Text <> "" Then txtKumak.Text = Strings.Left(txtKumak.Text, Len(txtKumak.Text) - 1)
         Else
@@ -218,7 +218,7 @@ Partial Public Class KioskHomeForm
     End Sub
 
 
-    Private Sub chkCal01_CheckedChanged(sender As Object, e As EventArgs) Handles chkCare01.CheckedChanged, chkCare02.CheckedChanged, chkCare03.CheckedChanged
+    Private Sub chkCare01_CheckedChanged(sender As Object, e As EventArgs) Handles chkCare01.CheckedChanged, chkCare02.CheckedChanged, chkCare03.CheckedChanged
         txtKumak.Text = ""
         lblMinapChong.Text = ""
         lblMiRestChong.Text = ""
@@ -292,17 +292,16 @@ Partial Public Class KioskHomeForm
         Dim PrintCheck As String = modCommon.WSREC.Setup251         '차팅관련 수납취소 setup
         ' With setup "Y" the rows are checked so that all of them belong to one vendor.
         If PrintCheck = "Y" Then     'Y 이면 미출력이 "카운터전달" or '미발행' 인 경우  수납불가
-            If paymentrChartCareAdd(True) Then Call CareResultShow()
+            If paymentChartCareAdd(True) Then Call CareResultShow()
         Else
-            If paymentrChartCareAdd(False) Then Call CareResultShow() '무조건 수납가능
+            If paymentChartCareAdd(False) Then Call CareResultShow() '무조건 수납가능
         End If
 
     End Sub
 
-    Private Function paymentrChartCareAdd(ByVal clickcare As Boolean) As Boolean
+    Private Function paymentChartCareAdd(ByVal clickcare As Boolean) As Boolean
 
         Dim osnblR(0) As modkioskQuarevik.snblRecord
-        Dim NewAuto(0) As String
         Dim vender As String = ""
         Dim Row As Integer
         Dim nn As Integer = 0
@@ -317,8 +316,6 @@ Partial Public Class KioskHomeForm
         Dim Snymd As String = Now.ToString("yyyyMMdd")
 
         With sprCareList.Sheets(0)
-            ReDim NewAuto(.RowCount - 1)
-
             ' Rows are visited bottom-up, in the same order SpreadCalculate used.
             For Row = (.RowCount - 1) To 0 Step -1
                 Dim objSnbR = New modkioskQuarevik.snbRecord
@@ -368,23 +365,23 @@ Partial Public Class KioskHomeForm
 
         With sprCareList.Sheets(0)
             osnblR.careCashKumak = 0
-            osnblR.careCardKumak = CDbl(tVal(.Cells(Row, .Columns("간병비카드금액").Index).Value))
+            osnblR.careCardKumak = tVal(.Cells(Row, .Columns("간병비카드금액").Index).Value)
             osnblR.careDcKumak = 0
             osnblR.careSDcKumak = 0
             ' Rest = unpaid - card amount for each type, e.g. 30,000 - 20,000 leaves 10,000.
-            osnblR.careRest = CDbl(tVal(.Cells(Row, .Columns("간병비미납금액").Index).Value) - tVal(.Cells(Row, .Columns("간병비카드금액").Index).Value))
+            osnblR.careRest = tVal(.Cells(Row, .Columns("간병비미납금액").Index).Value) - tVal(.Cells(Row, .Columns("간병비카드금액").Index).Value)
 
             osnblR.daiperCashKumak = 0
-            osnblR.daiperCardKumak = CDbl(tVal(.Cells(Row, .Columns("위생품카드금액").Index).Value))
+            osnblR.daiperCardKumak = tVal(.Cells(Row, .Columns("위생품카드금액").Index).Value)
             osnblR.daiperDcKumak = 0
             osnblR.daiperSDcKumak = 0
-            osnblR.daiperRest = CDbl(tVal(.Cells(Row, .Columns("위생품미납금액").Index).Value) - tVal(.Cells(Row, .Columns("위생품카드금액").Index).Value))
+            osnblR.daiperRest = tVal(.Cells(Row, .Columns("위생품미납금액").Index).Value) - tVal(.Cells(Row, .Columns("위생품카드금액").Index).Value)
 
             osnblR.etcCashKumak = 0
-            osnblR.etcCardKumak = CDbl(tVal(.Cells(Row, .Columns("기타카드금액").Index).Value))
+            osnblR.etcCardKumak = tVal(.Cells(Row, .Columns("기타카드금액").Index).Value)
             osnblR.etcDcKumak = 0
             osnblR.etcSDcKumak = 0
-            osnblR.etcRest = CDbl(tVal(.Cells(Row, .Columns("기타미납금액").Index).Value) - tVal(.Cells(Row, .Columns("기타카드금액").Index).Value))
+            osnblR.etcRest = tVal(.Cells(Row, .Columns("기타미납금액").Index).Value) - tVal(.Cells(Row, .Columns("기타카드금액").Index).Value)
         End With
 
         Dim R02Rest As Double = osnblR.careRest + osnblR.daiperRest + osnblR.etcRest

@@ -10,7 +10,7 @@ Partial Public Class KioskHomeForm
     'Windows Form 디자이너에 필요합니다.
     Private components As System.ComponentModel.IContainer
 
-    Friend WithEvents Key3Button As garroNo.myButton
+    Friend WithEvents KeypadButton3 As garroNo.myButton
     Friend WithEvents PanelEx3 As DevComponents.DotNetBar.PanelEx
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents AmountRightSpacer As DevComponents.DotNetBar.PanelEx

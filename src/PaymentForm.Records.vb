@@ -85,7 +85,7 @@ Partial Public Class PaymentForm
                         ' The same applies when minapKumakChanged reports a change for any
                         ' selected bill: the whole payment is dropped, not just that row.
                         If minapKumakChanged(nsnbR.restKumak, nsnbR.Auto) Then Return False
-                        newSnR.NotNapbu += Convert.ToDouble(modkioskQuarevik.tVal(.Cells(Row, .Columns("수납차액").Index).Value))
+                        newSnR.NotNapbu += modkioskQuarevik.tVal(.Cells(Row, .Columns("수납차액").Index).Value)
                         If AddSnbToPayment(newSnR, nsnbR.Auto) Then
                             ' Index "2" bills add to the date range and the original amount only,
                             ' with no balance or item lines. Kind "1" bills add item lines but no
@@ -121,24 +121,22 @@ Partial Public Class PaymentForm
         ' The array is sorted in place, so the sorted order reaches youngsuCall even though it is
         ' passed ByVal.
         Call slSort(newSlbR)
-        Dim chk As Boolean
-        Dim sntmp As String
+        Dim A4YongsuPrt As Boolean
         ' PrintSet = 1 selects the A4 receipt.
         If Public_Main.PrintSet = 1 Then
-            chk = True
+            A4YongsuPrt = True
         Else
-            chk = False
+            A4YongsuPrt = False
         End If
-        sntmp = My.Computer.Name
         If chksebuPrt.Checked = True Then
             ' snAuto is returned ByRef with the key of the saved payment. If saving fails, the
             ' function returns early, so snblAdd never runs.
-            If youngsuCall(newSnR, newStbR, newSlbR, CurrentUser, snAuto, True, chk, sntmp) = True Then
+            If youngsuCall(newSnR, newStbR, newSlbR, CurrentUser, snAuto, True, A4YongsuPrt, My.Computer.Name) = True Then
             Else
                 Return False
             End If
         Else
-            If youngsuCall(newSnR, newStbR, newSlbR, CurrentUser, snAuto, False, chk, sntmp) = False Then Return False
+            If youngsuCall(newSnR, newStbR, newSlbR, CurrentUser, snAuto, False, A4YongsuPrt, My.Computer.Name) = False Then Return False
         End If
         ' This must come after youngsuCall, because the history rows are linked to the payment key
         ' it produces.
@@ -331,12 +329,11 @@ Partial Public Class PaymentForm
     ''' </summary>
     Private Sub spreadToSnbl(ByVal Row As Integer, ByRef osnblR As modkioskQuarevik.snblRecord, ByVal snR As modkioskQuarevik.snRecord, ByVal snbAuto As Double, Optional ByRef advanceRest As Double = 0, Optional depositMinusTrue As Boolean = False)
         With spr_IbList.Sheets(0)
-            Dim miNap As Double = Convert.ToDouble(tVal(.Cells(Row, .Columns("미납금액").Index).Value))
             osnblR.cashKumak = 0
             osnblR.cashYongKumak = 0
-            osnblR.cardKumak = Convert.ToDouble(tVal(.Cells(Row, .Columns("기납금액").Index).Value))
+            osnblR.cardKumak = tVal(.Cells(Row, .Columns("기납금액").Index).Value)
             osnblR.dcKumak = 0
-            osnblR.restKumak = Convert.ToDouble(tVal(.Cells(Row, .Columns("수납차액").Index).Value))
+            osnblR.restKumak = tVal(.Cells(Row, .Columns("수납차액").Index).Value)
             osnblR.sdcKumak = 0
         End With
         osnblR.snbAuto = snbAuto

@@ -294,7 +294,7 @@ Partial Public Class PaymentForm
 
 
     Private Sub txtKumak_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtKumak.KeyPress
-        If Not ((e.KeyChar > "/"c And e.KeyChar < ":"c) Or e.KeyChar = Convert.ToChar(8)) Then
+        If Not ((e.KeyChar > "/"c And e.KeyChar < ":"c) Or e.KeyChar = ControlChars.Back) Then
             e.Handled = True
         End If
     End Sub

@@ -33,7 +33,7 @@ Partial Public Class PaymentForm
     ''' Restores step number 6 whenever this screen regains focus, because the closing loop below
     ''' counts down from it.
     ''' </summary>
-    Private Sub frmKibBonin_Activated(sender As Object, e As EventArgs) Handles Me.Activated
+    Private Sub PaymentForm_Activated(sender As Object, e As EventArgs) Handles Me.Activated
         modTimer.NowFormIndex = 6
     End Sub
 
@@ -48,10 +48,10 @@ Partial Public Class PaymentForm
             ' open frmCCpopup in six passes and stops at 0.
             Do
                 Dim childForm As Form = Application.OpenForms(String.Format("FF{0}", modTimer.NowFormIndex))
-                Dim childForm2 As Form = Application.OpenForms("frmCCpopup")
+                Dim popup As Form = Application.OpenForms("frmCCpopup")
 
                 If childForm IsNot Nothing Then childForm.Dispose()
-                If childForm2 IsNot Nothing Then childForm2.Dispose()
+                If popup IsNot Nothing Then popup.Dispose()
 
                 modTimer.NowFormIndex -= 1
             Loop While modTimer.NowFormIndex <> 0

@@ -123,18 +123,6 @@ Partial Public Class frmKIBsetting
 
         Dim KIBstr As KioskQuarevikSet = Nothing
 
-        Dim adAllPic01 As Bitmap
-        Dim adAllPic02 As Bitmap
-        Dim adAllPic03 As Bitmap
-        Dim adAllPic04 As Bitmap
-        Dim adAllPic05 As Bitmap
-
-        Dim adHalfPic01 As Bitmap
-        Dim adHalfPic02 As Bitmap
-        Dim adHalfPic03 As Bitmap
-        Dim adHalfPic04 As Bitmap
-        Dim adHalfPic05 As Bitmap
-
         Dim strSQL As String
         Dim selectDt As DataTable
 
@@ -296,18 +284,6 @@ Partial Public Class frmKIBsetting
                      WHERE kib_com = '{0}' ", MySqlHelper.EscapeString(KIBstr.kioskCom))
         selectDt = My_SELECT(myCon, strSQL, WSREC.DBDir)
 
-        adAllPic01 = Nothing
-        adAllPic02 = Nothing
-        adAllPic03 = Nothing
-        adAllPic04 = Nothing
-        adAllPic05 = Nothing
-
-        adHalfPic01 = Nothing
-        adHalfPic02 = Nothing
-        adHalfPic03 = Nothing
-        adHalfPic04 = Nothing
-        adHalfPic05 = Nothing
-
         ' These arrays are filled with copies of the flags, byte arrays and strings. The loops
         ' below change only the array elements, and the INSERT reads AdAllPic and adHalfPic, not
         ' the KIBstr fields. The form's own flags are reset once the row is written.
@@ -316,7 +292,7 @@ Partial Public Class frmKIBsetting
 
         Dim AdAllPic() As String = {KIBstr.adAllPic01, KIBstr.adAllPic02, KIBstr.adAllPic03, KIBstr.adAllPic04, KIBstr.adAllPic05}
 
-        Dim AdAllBmp() As Bitmap = {adAllPic01, adAllPic02, adAllPic03, adAllPic04, adAllPic05}
+        Dim AdAllBmp(4) As Bitmap
         Dim PB_ADall() As PictureBox = {pb_all01, pb_all02, pb_all03, pb_all04, pb_all05}
 
         Dim AdHalfimgExist() As Boolean = {AdHalfimgExist1, AdHalfimgExist2, AdHalfimgExist3, AdHalfimgExist4, AdHalfimgExist5}
@@ -324,7 +300,7 @@ Partial Public Class frmKIBsetting
 
         Dim adHalfPic() As String = {KIBstr.adHalfPic01, KIBstr.adHalfPic02, KIBstr.adHalfPic03, KIBstr.adHalfPic04, KIBstr.adHalfPic05}
 
-        Dim AdHalfBmp() As Bitmap = {adHalfPic01, adHalfPic02, adHalfPic03, adHalfPic04, adHalfPic05}
+        Dim AdHalfBmp(4) As Bitmap
         Dim PB_ADhalf() As PictureBox = {pb_half01, pb_half02, pb_half03, pb_half04, pb_half05}
 
         If selectDt.Rows.Count <> 0 Then
@@ -477,7 +453,7 @@ Partial Public Class frmKIBsetting
     ''' Returns the given name only if a kioskQuarevik row has exactly that kib_com. Otherwise it
     ''' returns Nothing, including when rows exist but none match.
     ''' </summary>
-    Private Function kioskCOMLoad(kioskComeName As String) As String
+    Private Function kioskCOMLoad(kioskComName As String) As String
 
         Dim strSql As String
         Dim SelectDt As DataTable
@@ -488,7 +464,7 @@ Partial Public Class frmKIBsetting
 
         If SelectDt.Rows.Count <> 0 Then
             For Each ROWS As DataRow In SelectDt.Rows
-                If kioskComeName = ROWS("kib_com") Then
+                If kioskComName = ROWS("kib_com") Then
                     kioskCOMLoad = ROWS("kib_com")
                     Exit Function
                 End If

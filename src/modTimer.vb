@@ -14,9 +14,6 @@ Module modTimer
         End If
         ' Count keeps falling below zero.
         Count = Count - 1
-        If Count = -2 Then
-            Count = Count
-        End If
     End Sub
 
     ''' <summary>

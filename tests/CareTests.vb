@@ -20,7 +20,7 @@ Public Class CareTests
         While care.txtKumak.Text <> ""
             care.KeypadDeleteButton.PerformClick()
         End While
-        Dim keys = {care.KeypadButton0, care.KeypadButton1, care.KeypadButton2, care.Key3Button, care.KeypadButton4, care.KeypadButton5,
+        Dim keys = {care.KeypadButton0, care.KeypadButton1, care.KeypadButton2, care.KeypadButton3, care.KeypadButton4, care.KeypadButton5,
                     care.KeypadButton6, care.KeypadButton7, care.KeypadButton8, care.KeypadButton9}
         For Each c As Char In digits
             keys(AscW(c) - AscW("0"c)).PerformClick()
