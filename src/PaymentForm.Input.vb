@@ -39,16 +39,10 @@ Partial Public Class PaymentForm
             objkeypad(10) = DeleteButton
             objkeypad(11) = EnterButton
 
-            Dim img1 As New Bitmap(My.Resources.allC10)
-            Dim img2 As New Bitmap(My.Resources.allC11)
+            Dim imgC As Image = New Bitmap(My.Resources.allC10) '미선택
+            Dim imgC1 As Image = New Bitmap(My.Resources.allC11) '선택
 
-            Dim CellType1 As New FarPoint.Win.Spread.CellType.ImageCellType
-
-            Dim imgC As Image = img1 '미선택
-            Dim imgC1 As Image = img2 '선택
-
-
-            spr_IbList.Sheets(0).ColumnHeader.Cells(0, 0).CellType = CellType1
+            spr_IbList.Sheets(0).ColumnHeader.Cells(0, 0).CellType = New FarPoint.Win.Spread.CellType.ImageCellType
 
             With spr_IbList.Sheets(0)
                 If chkCal01.Checked = True Then
@@ -287,15 +281,10 @@ Partial Public Class PaymentForm
         If e.Column = 0 Then
             With spr_IbList_Sheet1
 
-                Dim img1 As New Bitmap(My.Resources.allC10)
-                Dim img2 As New Bitmap(My.Resources.allC11)
+                Dim imgC As Image = New Bitmap(My.Resources.allC10) '미선택
+                Dim imgC1 As Image = New Bitmap(My.Resources.allC11) '선택
 
-                Dim CellType1 As New FarPoint.Win.Spread.CellType.ImageCellType
-
-                Dim imgC As Image = img1 '미선택
-                Dim imgC1 As Image = img2 '선택
-
-                .ColumnHeader.Cells(0, 0).CellType = CellType1
+                .ColumnHeader.Cells(0, 0).CellType = New FarPoint.Win.Spread.CellType.ImageCellType
 
                 If .Cells(.ActiveRowIndex, 0).Value = True Then
                     val1 = Val(Replace(.Cells(.ActiveRowIndex, .Columns("미납금액").Index).Value, ",", ""))
@@ -387,15 +376,10 @@ Partial Public Class PaymentForm
                     Exit Sub
                 End If
                 With spr_IbList.ActiveSheet
-                    Dim img1 As New Bitmap(My.Resources.allC10)
-                    Dim img2 As New Bitmap(My.Resources.allC11)
+                    Dim imgC As Image = New Bitmap(My.Resources.allC10) '미선택
+                    Dim imgC1 As Image = New Bitmap(My.Resources.allC11) '선택
 
-                    Dim CellType1 As New FarPoint.Win.Spread.CellType.ImageCellType
-
-                    Dim imgC As Image = img1 '미선택
-                    Dim imgC1 As Image = img2 '선택
-
-                    .ColumnHeader.Cells(0, 0).CellType = CellType1
+                    .ColumnHeader.Cells(0, 0).CellType = New FarPoint.Win.Spread.CellType.ImageCellType
 
                     ' The header Tag names what the next header click does: "C" checks all rows,
                     ' anything else clears them. The Tag flips after each click.

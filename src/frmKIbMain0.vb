@@ -259,13 +259,13 @@ Public Class frmKIbMain0
         pnl_kioskMain.Hide()
         If VideoAd = 1 Then amp_ad.Ctlcontrols.stop()
         Dim openPnl As New DevComponents.DotNetBar.PanelEx
-        Dim Form5 As New ChartPageForm
+        Dim chartForm As New ChartPageForm
         pnl_main.Controls.Add(openPnl)
         openPnl.Dock = DockStyle.Fill
-        With Form5
+        With chartForm
             .TopLevel = False
             .FormBorderStyle = FormBorderStyle.None
-            openPnl.Controls.Add(Form5)
+            openPnl.Controls.Add(chartForm)
             .Dock = DockStyle.Fill
             .Public_Main = Me
             .BeforeInfo = 1
