@@ -19,20 +19,20 @@ Partial Public Class KioskHomeForm
         lblResetTime.Text = CStr(Count) + "초 후 대기화면"
         Count = Public_Main.Count
 
-        Dim t As Integer
-        Dim b As Integer
+        Dim care As Integer
+        Dim daiper As Integer
         Dim etc As Integer
 
         If chkCare01.Checked = True Then
-            t = 1
+            care = 1
         Else
-            t = 0
+            care = 0
         End If
 
         If chkCare02.Checked = True Then
-            b = 1
+            daiper = 1
         Else
-            b = 0
+            daiper = 0
         End If
 
         If chkCare03.Checked = True Then
@@ -42,7 +42,7 @@ Partial Public Class KioskHomeForm
         End If
 
 
-        Dim sbr As Boolean = SpreadCalculate(t, b, etc)
+        Dim sbr As Boolean = SpreadCalculate(care, daiper, etc)
 
         ' When the amount is rejected, the entry is cleared so the patient starts over.
         If sbr = False Then
